@@ -26,7 +26,6 @@ Public Class StartTests
             Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToList()
             Button(form, text).PerformClick()
             Dim started = Process.GetProcesses().Where(Function(p) Not before.Contains(p.Id)).ToList()
-            Console.WriteLine(String.Join(",", started.Select(Function(p) p.ProcessName)))
             Assert.NotEmpty(started)
             For Each p In started
                 Process.GetProcessById(p.Id).Kill()
