@@ -23,12 +23,11 @@ namespace WindowNetserwer1
             bool lockTaken = false;
             try
             {
-                global::System.Threading.Monitor.Enter((object)list, ref lockTaken);
+                global::System.Threading.Monitor.Enter(list, ref lockTaken);
                 if (__ENCList.Count == __ENCList.Capacity)
                 {
                     int j = 0;
-                    int loopTo = __ENCList.Count - 1;
-                    for (int i = 0; i <= loopTo; i++)
+                    for (int i = 0; i < __ENCList.Count; i++)
                     {
                         var wr = __ENCList[i];
                         if (wr.IsAlive)
@@ -41,12 +40,12 @@ namespace WindowNetserwer1
                     __ENCList.RemoveRange(j, __ENCList.Count - j);
                     __ENCList.Capacity = __ENCList.Count;
                 }
-                __ENCList.Add(new global::System.WeakReference(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(value)));
+                __ENCList.Add(new global::System.WeakReference(value));
             }
             finally
             {
                 if (lockTaken)
-                    global::System.Threading.Monitor.Exit((object)list);
+                    global::System.Threading.Monitor.Exit(list);
             }
         }
 
