@@ -28,7 +28,7 @@ Public Class StartTests
             Dim started = Process.GetProcesses().Where(Function(p) Not before.Contains(p.Id)).ToList()
             Assert.NotEmpty(started)
             For Each p In started
-                Process.GetProcessById(p.Id).Kill()
+                p.Kill()
             Next
         End Using
     End Sub

@@ -38,7 +38,7 @@ namespace WindowNetserwer1.Tests
                 Menu(form, "Price").DropDownItems[0].PerformClick();
                 var started = Process.GetProcesses().Where(p => !before.Contains(p.Id)).ToList();
                 Assert.NotEmpty(started);
-                started.ForEach(p => Process.GetProcessById(p.Id).Kill());
+                started.ForEach(p => p.Kill());
             }
         }
     }
